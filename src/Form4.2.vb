@@ -218,14 +218,14 @@ Partial Public Class Form4
     Private Function CheckSearchOld(ByVal textFrom As TextBox, ByVal textTo As TextBox, ByVal tab As TabPage) As Boolean
         ' Padding to three characters with zeros lets a string comparison follow numeric order.
         ' For example, "9" becomes "009" and "25" becomes "025", so "009" < "025" as 9 < 25.
-        ' Without padding, "9" > "25" as strings. An empty box becomes "000", so a blank bound
-        ' never fails the check.
+        ' Without padding, "9" > "25" as strings. An empty "from" becomes "000" and an empty "to"
+        ' is not compared, so a blank bound never fails the check.
         Dim fromInt As String = textFrom.Text.PadLeft(3, "0"c)
         Dim toInt As String = textTo.Text.PadLeft(3, "0"c)
 
         ' This is a string comparison, not a numeric one. It matches numeric order only while both
         ' values are digits and at most three characters long, because longer text is not padded.
-        If (fromInt > toInt) Then
+        If (textTo.Text <> "" AndAlso fromInt > toInt) Then
             Me.TabControl1.SelectedTab = tab
             ShowMessageWarning(SEARCH_OLD_ERROR_TEXT)
             Return False

@@ -58,6 +58,8 @@ Public Class Form4Tests
         form.ProfSeibetsuO7.Checked = True
         form.SearchOldFrom7.Text = ""
         form.SearchOldTo7.Text = ""
+        form.SearchOldFrom8.Text = "20"
+        form.SearchOldTo8.Text = ""
 
         Assert.Empty(ClickClosingMessageBoxes(form.Button1))
 
@@ -82,6 +84,7 @@ Public Class Form4Tests
         Assert.Equal(3, saved.ProfSeibetsu7)
         Assert.Equal("", saved.ProfOldFrom7)
         Assert.Equal("", saved.ProfOldTo7)
+        Assert.Equal("20", saved.ProfOldFrom8)
     End Sub
 
     <Fact>
