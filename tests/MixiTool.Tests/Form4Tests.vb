@@ -106,6 +106,23 @@ Public Class Form4Tests
     End Sub
 
     <Fact>
+    Public Sub OkShowsAnErrorWhenSavingFailsAndStaysOpen()
+        Dim failSave As System.Configuration.SettingsSavingEventHandler =
+            Sub() Throw New System.IO.IOException("書き込めません")
+        AddHandler Settings.SettingsSaving, failSave
+        Try
+            Dim form = OpenForm4()
+
+            Assert.Equal({"エラー"}, ClickClosingMessageBoxes(form.Button1))
+
+            Assert.True(form.Visible)
+            form.Close()
+        Finally
+            RemoveHandler Settings.SettingsSaving, failSave
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub CancelChangesNothingAndCloses()
         Settings.ProfKeyword3 = "保存済み"
         Settings.ProfSeibetsu3 = 1
