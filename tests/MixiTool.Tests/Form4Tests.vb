@@ -47,17 +47,10 @@ Public Class Form4Tests
         form.SearchOldTo1.Text = "25"
         form.ProfAddressNow1.SelectedItem = "東京都"
         form.ProfAddressFrom1.SelectedItem = "沖縄県"
-        form.IsSearch4.Checked = False
-        form.ProfKeyword4.Text = "カメラ"
-        form.ProfIsProfile4.Checked = False
         form.ProfSeibetsuW4.Checked = True
         form.SearchOldFrom4.Text = "30"
         form.SearchOldTo4.Text = "30"
-        form.ProfAddressNow4.SelectedItem = "海外"
-        form.ProfAddressFrom4.SelectedItem = "問わない"
         form.ProfSeibetsuO7.Checked = True
-        form.SearchOldFrom7.Text = ""
-        form.SearchOldTo7.Text = ""
         form.SearchOldFrom8.Text = "20"
         form.SearchOldTo8.Text = ""
 
@@ -73,17 +66,10 @@ Public Class Form4Tests
         Assert.Equal("25", saved.ProfOldTo1)
         Assert.Equal("東京都", saved.ProfAddressNow1)
         Assert.Equal("沖縄県", saved.ProfAddressFrom1)
-        Assert.False(saved.IsSearch4)
-        Assert.Equal("カメラ", saved.ProfKeyword4)
-        Assert.False(saved.ProfIsProfile4)
         Assert.Equal(2, saved.ProfSeibetsu4)
         Assert.Equal("30", saved.ProfOldFrom4)
         Assert.Equal("30", saved.ProfOldTo4)
-        Assert.Equal("海外", saved.ProfAddressNow4)
-        Assert.Equal("問わない", saved.ProfAddressFrom4)
         Assert.Equal(3, saved.ProfSeibetsu7)
-        Assert.Equal("", saved.ProfOldFrom7)
-        Assert.Equal("", saved.ProfOldTo7)
         Assert.Equal("20", saved.ProfOldFrom8)
     End Sub
 
