@@ -6,7 +6,7 @@ Partial Public Class Form4
     ''' block has the same shape, so a change to one preset's loading has to be repeated in the
     ''' other nine.
     ''' </summary>
-    Private Sub Form2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form4_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' One Try covers all ten blocks. If a read fails in preset 4, the rest of preset 4 and all
         ' of presets 5 to 10 keep whatever values the controls already had.
         Try
