@@ -220,12 +220,12 @@ Partial Public Class Form4
         ' For example, "9" becomes "009" and "25" becomes "025", so "009" < "025" as 9 < 25.
         ' Without padding, "9" > "25" as strings. An empty "from" becomes "000" and an empty "to"
         ' is not compared, so a blank bound never fails the check.
-        Dim fromInt As String = textFrom.Text.PadLeft(3, "0"c)
-        Dim toInt As String = textTo.Text.PadLeft(3, "0"c)
+        Dim fromPadded As String = textFrom.Text.PadLeft(3, "0"c)
+        Dim toPadded As String = textTo.Text.PadLeft(3, "0"c)
 
         ' This is a string comparison, not a numeric one. It matches numeric order only while both
         ' values are digits and at most three characters long, because longer text is not padded.
-        If (textTo.Text <> "" AndAlso fromInt > toInt) Then
+        If (textTo.Text <> "" AndAlso fromPadded > toPadded) Then
             Me.TabControl1.SelectedTab = tab
             ShowMessageWarning(SEARCH_OLD_ERROR_TEXT)
             Return False
